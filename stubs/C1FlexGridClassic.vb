@@ -1,6 +1,5 @@
 ' Stand-in for ComponentOne's C1FlexGridClassic (FlexGrid Classic), which no registry here serves.
 ' It holds and shows its cells in a DataGridView; row 0 is the fixed header row.
-Imports System.ComponentModel
 
 Namespace C1.Win.C1FlexGrid
     Public Enum VisualStyle

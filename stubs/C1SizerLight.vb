@@ -1,6 +1,5 @@
 ' Stand-in for ComponentOne's C1SizerLight, which no registry here serves.
 ' It keeps its settings and resizes nothing: fmPromo turns auto-resize off for itself.
-Imports System.ComponentModel
 
 Namespace C1.Win.C1Sizer
     Public Class C1SizerLight

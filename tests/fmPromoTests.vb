@@ -1,5 +1,3 @@
-Imports AP301
-
 ''' <summary>The jobs of fmPromo, started as Sub Main starts it: gINIFile and gCntStr set, then the form shown.</summary>
 Public Class fmPromoTests
     Private Shared Function LogText(ByVal psFolder As String) As String

@@ -1,5 +1,7 @@
 Public Class fmPromo
 
+    Private ToolTip1 As ToolTip
+
     Private Sub initForm()
         On Error GoTo initForm_Error   '所有錯誤交給 ErrorProc 處理
 
@@ -9,7 +11,7 @@ Public Class fmPromo
         DoEvents()
 
         '顯示 Build Date
-        Dim ToolTip1 = New ToolTip()
+        ToolTip1 = New ToolTip(Me.components)
         ToolTip1.SetToolTip(lblProgID, App.UpdateDate)
 
         'Write Log
@@ -118,7 +120,6 @@ cmdViewLog_Click_Error:
         ' A click replaces the build-date tooltip with the executable's file creation time.
         lvMsg = lvFileInfo.CreationTime
 
-        Dim ToolTip1 = New ToolTip()
         ToolTip1.SetToolTip(lblProgID, lvMsg)
 
         Exit Sub

@@ -1,12 +1,10 @@
 ' Stand-in for ComponentOne's C1SizerLight, which no registry here serves.
-' It keeps its settings and resizes nothing: fmPromo turns auto-resize off for itself.
+' It resizes nothing: fmPromo turns auto-resize off for itself.
 
 Namespace C1.Win.C1Sizer
     Public Class C1SizerLight
         Inherits Component
         Implements ISupportInitialize
-
-        Private ReadOnly mAutoResize As New Dictionary(Of Control, Boolean)
 
         Public Sub New(ByVal container As IContainer)
             container.Add(Me)
@@ -16,7 +14,6 @@ Namespace C1.Win.C1Sizer
         Public Property ResizeFonts As Boolean
 
         Public Sub SetAutoResize(ByVal pControl As Control, ByVal pbAutoResize As Boolean)
-            mAutoResize(pControl) = pbAutoResize
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

@@ -108,7 +108,6 @@ cmdViewLog_Click_Error:
 
     Private Sub lblProgID_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblProgID.Click
         On Error GoTo lblProgID_Click_Error
-        Dim lvMsg As Object
         Dim lvFileLocation As String
         Dim lvFileName As String
         Dim lvFileInfo As System.IO.FileInfo
@@ -118,9 +117,7 @@ cmdViewLog_Click_Error:
         lvFileInfo = My.Computer.FileSystem.GetFileInfo(lvFileLocation & "\" & lvFileName)
 
         ' A click replaces the build-date tooltip with the executable's file creation time.
-        lvMsg = lvFileInfo.CreationTime
-
-        ToolTip1.SetToolTip(lblProgID, lvMsg)
+        ToolTip1.SetToolTip(lblProgID, lvFileInfo.CreationTime)
 
         Exit Sub
 
